@@ -129,12 +129,11 @@ Module WinCESystemInfo
 
         Get
 
-            Dim Res As Boolean
             Dim sb As New StringBuilder(256)
 
             ' The builder's capacity of 256 characters is passed as the size of the buffer the
             ' call may fill.
-            Res = SystemParametersInfo(SPI_GETOEMINFO, sb.Capacity, sb, 0)
+            SystemParametersInfo(SPI_GETOEMINFO, sb.Capacity, sb, 0)
 
             Return sb.ToString()
 
