@@ -27,15 +27,15 @@ Module WinCESystemInfo
 
         Get
 
-            Dim iVer As Integer
+            Dim iPlatform As Integer
             Dim sOSName As String
             Dim sPlatformType As String
 
-            iVer = Environment.OSVersion.Platform
+            iPlatform = Environment.OSVersion.Platform
 
             ' Any platform other than Windows CE gets "?" before the Symbol library is asked for
             ' the platform type.
-            If iVer <> PlatformID.WinCE Then
+            If iPlatform <> PlatformID.WinCE Then
                 Return "?"
             End If
 
